@@ -2,14 +2,12 @@ Public Class lConvt
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Dim cmPerInch As Decimal = 2.54D
-            ' Rounded reciprocal of 2.54, so 2.54 cm gives 0.99999999898 inch, not exactly 1.
-            Dim inchPerCm As Decimal = 0.393700787D
             ' CDec throws on empty or non-numeric text; the Catch then shows "Error." instead.
             Dim number As Decimal = CDec(TextBox1.Text)
             If iC.Checked = True Then
                 TextBox2.Text = number * cmPerInch
             ElseIf cI.Checked = True Then
-                TextBox2.Text = number * inchPerCm
+                TextBox2.Text = number / cmPerInch
             End If
         Catch ex As Exception
             TextBox2.Text = "Error."
