@@ -56,23 +56,15 @@ Public Class ConverterTests
     End Sub
 
     <Theory>
-    <InlineData("iC", "10", "25.40")>
-    <InlineData("cI", "2.54", "1")>
-    <InlineData("cI", "", "Error.")>
-    <InlineData("iC", "ten", "Error.")>
-    Public Sub Length(ByVal choice As String, ByVal number As String, ByVal expected As String)
-        Using screen As New lConvt
-            screen.Show()
-            Assert.Equal(expected, Answer(screen, choice, number))
-        End Using
-    End Sub
-
-    <Theory>
-    <InlineData("c2f", "100", "212")>
-    <InlineData("c2c", "212", "100")>
-    <InlineData("c2f", "hot", "Error.")>
-    Public Sub Temperature(ByVal choice As String, ByVal number As String, ByVal expected As String)
-        Using screen As New tConvt
+    <InlineData(GetType(lConvt), "iC", "10", "25.40")>
+    <InlineData(GetType(lConvt), "cI", "2.54", "1")>
+    <InlineData(GetType(lConvt), "cI", "", "Error.")>
+    <InlineData(GetType(lConvt), "iC", "ten", "Error.")>
+    <InlineData(GetType(tConvt), "c2f", "100", "212")>
+    <InlineData(GetType(tConvt), "c2c", "212", "100")>
+    <InlineData(GetType(tConvt), "c2f", "hot", "Error.")>
+    Public Sub Converts(ByVal screenType As Type, ByVal choice As String, ByVal number As String, ByVal expected As String)
+        Using screen As Form = DirectCast(Activator.CreateInstance(screenType), Form)
             screen.Show()
             Assert.Equal(expected, Answer(screen, choice, number))
         End Using
