@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ' All in one class, so xunit runs them one after another on the one display.
 Public Class ConverterTests
     ' Enters the number, chooses the conversion and clicks Get Answer! on a shown converter.
