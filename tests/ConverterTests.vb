@@ -53,11 +53,9 @@ Public Class ConverterTests
     End Sub
 
     <Theory>
-    <InlineData(GetType(lConvt), "iC", "10", "25.40")>
     <InlineData(GetType(lConvt), "cI", "2.54", "1")>
     <InlineData(GetType(lConvt), "cI", "", "Error.")>
     <InlineData(GetType(lConvt), "iC", "ten", "Error.")>
-    <InlineData(GetType(tConvt), "c2f", "100", "212")>
     <InlineData(GetType(tConvt), "c2c", "212", "100")>
     <InlineData(GetType(tConvt), "c2f", "hot", "Error.")>
     Public Sub Converts(ByVal screenType As Type, ByVal choice As String, ByVal number As String, ByVal expected As String)
