@@ -25,7 +25,7 @@ Partial Class tConvt
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.TextBox2 = New System.Windows.Forms.TextBox
         Me.c2f = New System.Windows.Forms.RadioButton
-        Me.c2c = New System.Windows.Forms.RadioButton
+        Me.f2c = New System.Windows.Forms.RadioButton
         Me.Button1 = New System.Windows.Forms.Button
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
         Me.SuspendLayout()
@@ -63,13 +63,13 @@ Partial Class tConvt
         Me.c2f.TabIndex = 3
         Me.c2f.Text = "Celsius to Fahrenheit"
         '
-        'c2c
+        'f2c
         '
-        Me.c2c.Location = New System.Drawing.Point(51, 74)
-        Me.c2c.Name = "c2c"
-        Me.c2c.Size = New System.Drawing.Size(143, 20)
-        Me.c2c.TabIndex = 4
-        Me.c2c.Text = "Fahrenheit to Celsius"
+        Me.f2c.Location = New System.Drawing.Point(51, 74)
+        Me.f2c.Name = "f2c"
+        Me.f2c.Size = New System.Drawing.Size(143, 20)
+        Me.f2c.TabIndex = 4
+        Me.f2c.Text = "Fahrenheit to Celsius"
         '
         'Button1
         '
@@ -90,7 +90,7 @@ Partial Class tConvt
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(240, 268)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.c2c)
+        Me.Controls.Add(Me.f2c)
         Me.Controls.Add(Me.c2f)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.TextBox1)
@@ -105,7 +105,7 @@ Partial Class tConvt
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents c2f As System.Windows.Forms.RadioButton
-    Friend WithEvents c2c As System.Windows.Forms.RadioButton
+    Friend WithEvents f2c As System.Windows.Forms.RadioButton
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
 End Class

@@ -6,7 +6,7 @@ Public Class tConvt
             If c2f.Checked = True Then
                 ' 1.8 is a Double literal, so this runs in Double; 100 gives 212.
                 TextBox2.Text = (number * 1.8 + 32)
-            ElseIf c2c.Checked = True Then
+            ElseIf f2c.Checked = True Then
                 ' 212 gives 100.
                 TextBox2.Text = (number - 32) * 5 / 9
             End If
@@ -20,7 +20,7 @@ Public Class tConvt
        ByVal e As System.EventArgs) _
        Handles MenuItem1.Click
         c2f.Checked = False
-        c2c.Checked = False
+        f2c.Checked = False
         TextBox1.Text = ""
         TextBox2.Text = ""
         Me.Close()

@@ -56,7 +56,7 @@ Public Class ConverterTests
     <InlineData(GetType(lConvt), "cI", "2.54", "1")>
     <InlineData(GetType(lConvt), "cI", "", "Error.")>
     <InlineData(GetType(lConvt), "iC", "ten", "Error.")>
-    <InlineData(GetType(tConvt), "c2c", "212", "100")>
+    <InlineData(GetType(tConvt), "f2c", "212", "100")>
     <InlineData(GetType(tConvt), "c2f", "hot", "Error.")>
     Public Sub Converts(ByVal screenType As Type, ByVal choice As String, ByVal number As String, ByVal expected As String)
         Using screen As Form = DirectCast(Activator.CreateInstance(screenType), Form)
